@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button14 As Button
+    Friend WithEvents Button13 As Button
+    Friend WithEvents Button12 As Button
+    Friend WithEvents Button11 As Button
+    Friend WithEvents Button10 As Button
+    Friend WithEvents Button9 As Button
+    Friend WithEvents Button8 As Button
+    Friend WithEvents Button7 As Button
+    Friend WithEvents Button6 As Button
+    Friend WithEvents Button5 As Button
+    Friend WithEvents Button4 As Button
+    Friend WithEvents Button3 As Button
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox133 As ComboBox
+    Friend WithEvents ComboBox134 As ComboBox
+    Friend WithEvents ComboBox135 As ComboBox
+    Friend WithEvents ComboBox136 As ComboBox
+    Friend WithEvents ComboBox137 As ComboBox
+    Friend WithEvents ComboBox139 As ComboBox
+    Friend WithEvents ComboBox138 As ComboBox
+    Friend WithEvents ComboBox144 As ComboBox
+    Friend WithEvents ComboBox143 As ComboBox
+    Friend WithEvents ComboBox142 As ComboBox
+    Friend WithEvents ComboBox141 As ComboBox
+    Friend WithEvents ComboBox140 As ComboBox
+    Friend WithEvents ComboBox145 As ComboBox
+    Friend WithEvents ComboBox146 As ComboBox
+    Friend WithEvents ComboBox147 As ComboBox
+    Friend WithEvents ComboBox148 As ComboBox
+    Friend WithEvents ComboBox149 As ComboBox
+    Friend WithEvents ComboBox156 As ComboBox
+    Friend WithEvents ComboBox155 As ComboBox
+    Friend WithEvents ComboBox150 As ComboBox
+    Friend WithEvents ComboBox154 As ComboBox
+    Friend WithEvents ComboBox153 As ComboBox
+    Friend WithEvents ComboBox151 As ComboBox
+    Friend WithEvents ComboBox152 As ComboBox
+    Friend WithEvents CheckBox13 As CheckBox
+    Friend WithEvents CheckBox12 As CheckBox
+    Friend WithEvents CheckBox11 As CheckBox
+End Class
