@@ -50,6 +50,13 @@ Partial Public Class Form1
     Dim Usoll(2) As Byte
     Dim RcSetPtOf(12) As UShort
     Dim RcSetPtOn(12) As UShort
+    ''' <summary>
+    ''' The thirteen per-output arrays above in the unit's memory order: array k holds offsets
+    ''' 2 + 12k to 13 + 12k, one byte an output. ModuleCombos holds their 156 combos in the same
+    ''' order, so combo i shows offset 2 + i.
+    ''' </summary>
+    Dim ModuleData()() As Byte = {FlashCnt1, FlashCnt2, FlashPas1, FlashPas2, Brightnes, BulbTimUp, BulbTimOn, BulbTimDn, BulbTimOf, BlinkTmOn, BlinkTmOf, OutputTyp, InpSource}
+    Dim ModuleCombos() As ComboBox
 
 
     Dim AkkuText() As String = {"2S LiPo", "3S LiPo", "2S LiFePo", "3S LiFePo"}
@@ -75,6 +82,22 @@ Partial Public Class Form1
 
     Public Sub New()
         InitializeComponent()
+        ModuleCombos = {ComboBox56, ComboBox57, ComboBox58, ComboBox59, ComboBox60, ComboBox61, ComboBox62, ComboBox63, ComboBox64, ComboBox65, ComboBox123, ComboBox124,
+            ComboBox67, ComboBox68, ComboBox69, ComboBox70, ComboBox71, ComboBox72, ComboBox73, ComboBox74, ComboBox75, ComboBox76, ComboBox125, ComboBox126,
+            ComboBox79, ComboBox80, ComboBox81, ComboBox82, ComboBox83, ComboBox84, ComboBox85, ComboBox86, ComboBox87, ComboBox88, ComboBox127, ComboBox128,
+            ComboBox90, ComboBox91, ComboBox92, ComboBox93, ComboBox94, ComboBox95, ComboBox96, ComboBox97, ComboBox98, ComboBox99, ComboBox129, ComboBox130,
+            ComboBox101, ComboBox102, ComboBox103, ComboBox104, ComboBox105, ComboBox106, ComboBox107, ComboBox108, ComboBox109, ComboBox110, ComboBox131, ComboBox132,
+            ComboBox35, ComboBox36, ComboBox37, ComboBox38, ComboBox39, ComboBox40, ComboBox41, ComboBox42, ComboBox43, ComboBox44, ComboBox89, ComboBox100,
+            ComboBox133, ComboBox134, ComboBox135, ComboBox136, ComboBox137, ComboBox138, ComboBox139, ComboBox140, ComboBox141, ComboBox142, ComboBox143, ComboBox144,
+            ComboBox46, ComboBox47, ComboBox48, ComboBox49, ComboBox50, ComboBox51, ComboBox52, ComboBox53, ComboBox54, ComboBox55, ComboBox111, ComboBox122,
+            ComboBox145, ComboBox146, ComboBox147, ComboBox148, ComboBox149, ComboBox150, ComboBox151, ComboBox152, ComboBox153, ComboBox154, ComboBox155, ComboBox156,
+            ComboBox13, ComboBox14, ComboBox15, ComboBox16, ComboBox17, ComboBox18, ComboBox19, ComboBox20, ComboBox21, ComboBox22, ComboBox45, ComboBox66,
+            ComboBox25, ComboBox26, ComboBox27, ComboBox28, ComboBox29, ComboBox30, ComboBox31, ComboBox32, ComboBox33, ComboBox34, ComboBox77, ComboBox78,
+            ComboBox1, ComboBox2, ComboBox3, ComboBox4, ComboBox5, ComboBox6, ComboBox7, ComboBox8, ComboBox9, ComboBox10, ComboBox11, ComboBox12,
+            ComboBox112, ComboBox113, ComboBox114, ComboBox115, ComboBox116, ComboBox117, ComboBox118, ComboBox119, ComboBox120, ComboBox121, ComboBox23, ComboBox24}
+        For Each Box As ComboBox In ModuleCombos
+            AddHandler Box.SelectedIndexChanged, AddressOf ModuleCombo_SelectedIndexChanged
+        Next
     End Sub
 
     ''' <summary>
@@ -110,6 +133,20 @@ Partial Public Class Form1
         n = COM.SelectedIndex
         port = COM.Items(n)
         Label14.Text = port
+
+        ' Starts over on the chosen port as Init does on the first one: a full read, then polling.
+        On Error GoTo L0
+        ClosePort()
+        SerialPort1.PortName = port
+        Data = "2,1,0,224,"
+        OpenPort()
+        State = 0
+        Timer1.Interval = 500
+        Timer1.Start()
+        Exit Sub
+L0:
+        Label12.Text = "No Port available"
+        Label12.ForeColor = Color.Red
 
     End Sub
 
@@ -287,6 +324,24 @@ L0:
         Usoll(1) = TrackBar2.Value
         Label20.Text = CheckUsoll(Usoll(1)) & "V"
         MakeTxData("2,2,161,1,", Usoll(1))
+
+    End Sub
+
+    ''' <summary>
+    ''' Writes a per-output combo's new item to its offset, 2 + its place in ModuleCombos.
+    ''' </summary>
+    Private Sub ModuleCombo_SelectedIndexChanged(sender As Object, e As EventArgs)
+        MakeTxData("2,2," & Convert.ToString(Array.IndexOf(ModuleCombos, sender) + 2) & ",1,", CType(sender, ComboBox).SelectedIndex)
+
+    End Sub
+
+    Private Sub ComboBox157_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox157.SelectedIndexChanged
+        MakeTxData("2,2,0,1,", ComboBox157.SelectedIndex)
+
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
+        MakeTxData("2,2,1,1,", If(CheckBox1.Checked, 1, 0))
 
     End Sub
 
@@ -603,6 +658,76 @@ L0:
 
     End Sub
 
+    ''' <summary>
+    ''' Takes a read reply or a write echo into the settings: byte i of s belongs to offset
+    ''' Offset + i, for Bytes bytes. Offsets 158, 159 and from 162 on are not kept here.
+    ''' </summary>
+    Private Sub GetModuleData(ByVal s() As Byte)
+        Dim i As Integer
+        Dim adr As Integer
+
+        For i = 0 To Bytes - 1
+            adr = Offset + i
+            If adr = 0 Then AkkuType = s(i)
+            If adr = 1 Then HeliMode = s(i)
+            If adr >= 2 And adr < 158 Then ModuleData((adr - 2) \ 12)((adr - 2) Mod 12) = s(i)
+            If adr = 160 Or adr = 161 Then Usoll(adr - 160) = s(i)
+        Next
+
+    End Sub
+
+    ''' <summary>
+    ''' Shows offsets ofs to ofs + bts - 1, held in s from index 0, on the screen, then switches
+    ''' every row to suit its output type.
+    ''' </summary>
+    Private Sub UpdateModules(ByVal ofs As UShort, ByVal bts As UShort, ByVal s() As Byte)
+        Dim i As Integer
+        Dim adr As Integer
+        Dim n As Integer
+        Dim Blink As Boolean
+        Dim Afterburner As Boolean
+
+        For i = 0 To bts - 1
+            adr = ofs + i
+            If adr = 0 Then ComboBox157.SelectedIndex = s(i)
+            If adr = 1 Then CheckBox1.Checked = (s(i) = 1)
+            If adr >= 2 And adr < 158 Then ModuleCombos(adr - 2).SelectedIndex = s(i)
+            If adr = 160 Then
+                TrackBar1.Value = s(i)
+                Label18.Text = CheckUsoll(s(i)) & "V"
+            End If
+            If adr = 161 Then
+                TrackBar2.Value = s(i)
+                Label20.Text = CheckUsoll(s(i)) & "V"
+            End If
+        Next
+
+        ' Time On and Time Off hold the blink combos (arrays 9 and 10) for a Blinking Light and the
+        ' bulb combos (arrays 6 and 8) otherwise.
+        For n = 0 To 11
+            Blink = (OutputTyp(n) = 1)
+            ModuleCombos(9 * 12 + n).Visible = Blink
+            ModuleCombos(10 * 12 + n).Visible = Blink
+            ModuleCombos(6 * 12 + n).Visible = Not Blink
+            ModuleCombos(8 * 12 + n).Visible = Not Blink
+        Next
+
+        ' The afterburner types 4 to 6 of A11 and A12 show the threshold bar and its label in place
+        ' of the Intensity and Source combos.
+        Afterburner = (OutputTyp(10) >= 4 And OutputTyp(10) <= 6)
+        TrackBar1.Visible = Afterburner
+        Label18.Visible = Afterburner
+        ComboBox131.Visible = Not Afterburner
+        ComboBox23.Visible = Not Afterburner
+
+        Afterburner = (OutputTyp(11) >= 4 And OutputTyp(11) <= 6)
+        TrackBar2.Visible = Afterburner
+        Label20.Visible = Afterburner
+        ComboBox132.Visible = Not Afterburner
+        ComboBox24.Visible = Not Afterburner
+
+    End Sub
+
     Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click
         Dim OpenFileName As String
 
@@ -695,6 +820,32 @@ L0:
         Timer1.Stop()
         ClosePort()
         End
+    End Sub
+
+    ''' <summary>
+    ''' Button 2n+1 is the On button of output n and Button 2n+2 its Off button: the unit takes the
+    ''' present position of the output's RC channel as set point 10 + n or 22 + n.
+    ''' </summary>
+    Private Sub RcButton_Click(sender As Object, e As EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click, Button10.Click, Button11.Click, Button12.Click, Button13.Click, Button14.Click, Button15.Click, Button16.Click, Button17.Click, Button18.Click, Button19.Click, Button20.Click, Button21.Click, Button22.Click, Button23.Click, Button24.Click
+        Dim b As Integer = ToInteger(Mid(CType(sender, Button).Name, 7)) - 1
+
+        MakeTxData("2,4," & Convert.ToString(If(b Mod 2 = 0, 10, 22) + b \ 2) & ",1,", InpSource(b \ 2))
+
+    End Sub
+
+    ''' <summary>
+    ''' CheckBox n+2 switches output n on for a test while it is ticked.
+    ''' </summary>
+    Private Sub TestBox_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox2.CheckedChanged, CheckBox3.CheckedChanged, CheckBox4.CheckedChanged, CheckBox5.CheckedChanged, CheckBox6.CheckedChanged, CheckBox7.CheckedChanged, CheckBox8.CheckedChanged, CheckBox9.CheckedChanged, CheckBox10.CheckedChanged, CheckBox11.CheckedChanged, CheckBox12.CheckedChanged, CheckBox13.CheckedChanged
+        Dim Box As CheckBox = CType(sender, CheckBox)
+
+        MakeTxData("2,5," & Convert.ToString(ToInteger(Mid(Box.Name, 9)) - 2) & ",1,", If(Box.Checked, 1, 0))
+
+    End Sub
+
+    Private Sub InfoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InfoToolStripMenuItem.Click
+        MessageBox.Show(Me.Text, Me.Text)
+
     End Sub
 
     Private Sub UpdateRcButton()
