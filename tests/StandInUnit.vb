@@ -54,6 +54,7 @@ Public Class StandInUnit
         Process.Start("kill", Socat.Id.ToString()).WaitForExit()
         Socat.WaitForExit(5000)
         File.Delete(Link)
+        File.Delete(ParFile)
     End Sub
 
 End Class
