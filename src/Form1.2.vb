@@ -48,8 +48,8 @@ Partial Public Class Form1
     Dim InpSource(12) As Byte
     Dim Reserve(2) As Byte
     Dim Usoll(2) As Byte
-    Dim RcSetPtOf(12) As UShort
-    Dim RcSetPtOn(12) As UShort
+    Dim RcSetPtOf(12) As UInteger
+    Dim RcSetPtOn(12) As UInteger
     ''' <summary>
     ''' The thirteen per-output arrays above in the unit's memory order: array k holds offsets
     ''' 2 + 12k to 13 + 12k, one byte an output. ModuleCombos holds their 156 combos in the same
@@ -517,7 +517,7 @@ L0:
                 Ret = SerialPort1.ReadExisting()
                 SerialPort1.DiscardInBuffer()
                 SeparateData(Ret)
-                If ReadData = True Then
+                If ReadData = True And Ret.StartsWith("2,1,0,224,") Then
                     WriteLcuDataToDisk()
                     ReadData = False
                 End If

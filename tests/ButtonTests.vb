@@ -7,15 +7,15 @@ Public Class ButtonTests
 
         m(2 + 12 * 12 + 0) = 1
         m(2 + 12 * 12 + 1) = 2
-        Using unit As New StandInUnit("/dev/ttyUSB70", m, "rc1=1500 rc2=1000")
+        Using unit As New StandInUnit("/dev/ttyUSB70", m, "rc1=1500 rc2=65535")
             Dim f As Form1 = Connect(unit)
 
             ' A1's On button on RC1: the unit keeps 1500 \ 256 = 5, shown as 6 * 256 + 5.
             f.Button1.PerformClick()
             WaitFor(Function() f.Button1.Text = "1541")
-            ' A2's Off button on RC2: 1000 \ 256 = 3, shown as 4 * 256 + 3.
+            ' A2's Off button on RC2: 65535 \ 256 = 255, shown as 256 * 256 + 255.
             f.Button4.PerformClick()
-            WaitFor(Function() f.Button4.Text = "1027")
+            WaitFor(Function() f.Button4.Text = "65791")
             Assert.Equal("1541", f.Button1.Text)
         End Using
     End Sub

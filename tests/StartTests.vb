@@ -64,7 +64,13 @@ Public Class StartTests
         File.Delete(saved)
         Using unit As New StandInUnit("/dev/ttyUSB70", DistinctMemory())
             Dim f As Form1 = Connect(unit)
-            OnDialog(f, Sub(d) ChooseFile(d, saved))
+            Combo(f, 12, 0).SelectedIndex = 2
+            WaitFor(Function() unit.Memory()(2 + 12 * 12) = 2)
+            ' The file is chosen while a live-value reply is still awaited.
+            OnDialog(f, Sub(d)
+                            WaitFor(Function() f.Timer2.Enabled And f.Timer2.Interval = 150)
+                            ChooseFile(d, saved)
+                        End Sub)
             f.SaveAsToolStripMenuItem.PerformClick()
             WaitFor(Function() ReadPar(saved) IsNot Nothing)
             Assert.Equal(unit.Memory(), ReadPar(saved))
