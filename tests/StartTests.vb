@@ -1,7 +1,7 @@
 
 ''' <summary>
-''' The jobs of the first start: show the unit's configuration and live values, store a name,
-''' save and open a .par file, abort.
+''' Showing the unit's configuration and live values, storing a name, saving and opening a .par
+''' file, and Abort.
 ''' </summary>
 Public Class StartTests
 
