@@ -21,7 +21,7 @@ Partial Public Class Form1
     Dim CRC As Byte
     Private Label As String
 
-    Dim Y As UInteger = 0
+    Dim ReplyLength As UInteger = 0
     Dim Cfg As String = ""
     Dim ReadCfg As String = ""
     Dim Data As String = ""
@@ -526,9 +526,9 @@ L0:
 
         If SerialPort1.IsOpen = True Then
 
-            Y = SerialPort1.BytesToRead
+            ReplyLength = SerialPort1.BytesToRead
 
-            If Y > 1 Then
+            If ReplyLength > 1 Then
                 ' Input arriving between ReadExisting and the discard is lost, so a reply must be
                 ' complete by the time Timer2 fires.
                 Ret = SerialPort1.ReadExisting()
@@ -544,7 +544,7 @@ L0:
 
             ' A reply of 4 bytes or fewer counts as no connection. State returns to 0 and Timer1
             ' restarts at 500 ms, so Data is sent again until the unit answers.
-            If (Y > 4) Then
+            If (ReplyLength > 4) Then
                 Connected = True
                 COM.Enabled = False
             Else
@@ -559,7 +559,7 @@ L0:
 
         End If
 
-        Y = 0
+        ReplyLength = 0
 
     End Sub
 
@@ -897,43 +897,43 @@ L0:
     End Sub
 
     Private Sub GetNewRcSetPoints(ByVal ofs As UShort, ByVal bts As UShort, ByVal s() As Byte)
-        Dim patu As UShort = 0
+        Dim adr As UShort = 0
 
-        Dim obts As UShort = ofs + bts - 1
+        Dim lastAdr As UShort = ofs + bts - 1
 
 
         ' Only offsets 10 to 33 are stored: 10 to 21 fill RcSetPtOn and 22 to 33 fill RcSetPtOf,
         ' one byte each.
-        For patu = ofs To obts
+        For adr = ofs To lastAdr
 
             ' The same byte feeds both halves. For example, a byte of 5 gives (5 + 1) * 256 + 5 =
             ' 1541.
-            If patu = 10 Then RcSetPtOn(0) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 11 Then RcSetPtOn(1) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 12 Then RcSetPtOn(2) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 13 Then RcSetPtOn(3) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 14 Then RcSetPtOn(4) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 15 Then RcSetPtOn(5) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 16 Then RcSetPtOn(6) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 17 Then RcSetPtOn(7) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 18 Then RcSetPtOn(8) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 19 Then RcSetPtOn(9) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 20 Then RcSetPtOn(10) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 21 Then RcSetPtOn(11) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
+            If adr = 10 Then RcSetPtOn(0) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 11 Then RcSetPtOn(1) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 12 Then RcSetPtOn(2) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 13 Then RcSetPtOn(3) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 14 Then RcSetPtOn(4) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 15 Then RcSetPtOn(5) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 16 Then RcSetPtOn(6) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 17 Then RcSetPtOn(7) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 18 Then RcSetPtOn(8) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 19 Then RcSetPtOn(9) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 20 Then RcSetPtOn(10) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 21 Then RcSetPtOn(11) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
 
 
-            If patu = 22 Then RcSetPtOf(0) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 23 Then RcSetPtOf(1) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 24 Then RcSetPtOf(2) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 25 Then RcSetPtOf(3) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 26 Then RcSetPtOf(4) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 27 Then RcSetPtOf(5) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 28 Then RcSetPtOf(6) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 29 Then RcSetPtOf(7) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 30 Then RcSetPtOf(8) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 31 Then RcSetPtOf(9) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 32 Then RcSetPtOf(10) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
-            If patu = 33 Then RcSetPtOf(11) = (s(patu - ofs) + 1) * 256 + (s(patu - ofs))
+            If adr = 22 Then RcSetPtOf(0) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 23 Then RcSetPtOf(1) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 24 Then RcSetPtOf(2) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 25 Then RcSetPtOf(3) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 26 Then RcSetPtOf(4) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 27 Then RcSetPtOf(5) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 28 Then RcSetPtOf(6) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 29 Then RcSetPtOf(7) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 30 Then RcSetPtOf(8) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 31 Then RcSetPtOf(9) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 32 Then RcSetPtOf(10) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
+            If adr = 33 Then RcSetPtOf(11) = (s(adr - ofs) + 1) * 256 + (s(adr - ofs))
 
         Next
 
