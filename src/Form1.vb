@@ -146,9 +146,7 @@ Partial Public Class Form1
     End Function
 
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles COM.SelectedIndexChanged
-        Dim n As UInteger
-        n = COM.SelectedIndex
-        port = COM.Items(n)
+        port = COM.Items(COM.SelectedIndex)
         Label14.Text = port
 
         ' Starts over on the chosen port as Init does on the first one: a full read, then polling.
@@ -295,9 +293,8 @@ L0:
     Private Sub GetTemperatureValue(ByVal s() As Byte)
         Dim v As String
 
-        ' The unit sends tenths of a degree, so 250 is shown as 25°C. CUShort keeps the value
-        ' unsigned.
-        v = Convert.ToString(Convert.ToDouble(CUShort(s(5) * 256 + s(4)), System.Globalization.CultureInfo.CurrentCulture) / 10)
+        ' The unit sends tenths of a degree, so 250 is shown as 25°C.
+        v = Convert.ToString(Convert.ToDouble(s(5) * 256 + s(4)) / 10)
 
         Label16.Text = v & "°C"
 
@@ -313,7 +310,7 @@ L0:
             s(6) = 10
         End If
 
-        v = Convert.ToString(Convert.ToDouble(s(6), System.Globalization.CultureInfo.CurrentCulture) / 10)
+        v = Convert.ToString(Convert.ToDouble(s(6)) / 10)
 
         Label15.Text = v & "V"
 
@@ -365,7 +362,6 @@ L0:
     Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles TextBox2.TextChanged
         Dim chrBytes(11) As Byte
         Dim Bytes As Byte
-        Dim Textlen As String = ""
 
         Dim i As Short
 
@@ -381,8 +377,7 @@ L0:
 
         Bytes = Len(Label)
 
-        Textlen = Convert.ToString(Bytes)
-        Data = "2,2,162," & Textlen
+        Data = "2,2,162," & Convert.ToString(Bytes)
         Data = Data & ","
 
         For i = 0 To Bytes - 1
@@ -571,18 +566,15 @@ L0:
     Private Sub SeparateData(ByVal s As String)
         Dim token As String()
         Dim i As UInteger = 0
-        Dim j As UInteger = 0
         Dim m As UInteger = 0
 
         If SerialPort1.IsOpen = True Then
 
             token = Split(s, ",")
 
-            m = CUShort(token.Count) - 1
+            m = token.Count - 1
 
             For i = 0 To m
-
-                token = Split(s, ",") 'Has to be reassigned each time the loop is executed
 
                 If (i = 0) Then             'Code for first element
                     LcuAdr = ToInteger(token(0))
@@ -600,15 +592,12 @@ L0:
                     Bytes = ToInteger(token(3))
                 End If
 
-                ' i and j advance together, so this runs for every token from the fifth on. A
-                ' trailing comma yields an empty last token, which ToInteger turns into 0.
-                If (i > 3 And i = j) Then   'Code for all other elements
+                ' A trailing comma yields an empty last token, which ToInteger turns into 0.
+                If (i > 3) Then   'Code for all other elements
 
-                    Value(j - 4) = ToInteger(token(i))
+                    Value(i - 4) = ToInteger(token(i))
 
                 End If
-
-                j = j + 1
             Next
 
             If (LcuAdr = 2) Then
@@ -746,8 +735,6 @@ L0:
     End Sub
 
     Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click
-        Dim OpenFileName As String
-
         On Error GoTo L0
 
 
@@ -759,12 +746,7 @@ L0:
 
         ' Der Dateiname ist auch im Eigenschaftsfeld: 
         '    me.openFileDialog1.filename enthalten
-        ' Ermitteln des gesamten Pfades
         Dim objreader As StreamReader = File.OpenText(OpenFileDialog1.FileName) 'An object of StreamReader class
-
-        Dim FlName As String = Path.GetFullPath(OpenFileDialog1.FileName)
-
-        OpenFileName = Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName)
 
         ReadCfg = ""
         ReadCfg = objreader.ReadLine()
@@ -786,17 +768,13 @@ L0:
     End Sub
 
     Private Sub SaveAsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveAsToolStripMenuItem.Click
-        Dim save As String
-
-
         On Error GoTo L0
 
 
         SaveFileDialog1.DefaultExt = "par"
         SaveFileDialog1.Filter = "Para files (*.par)|*.par"
 
-        save = SaveFileDialog1.ShowDialog()
-        If save <> CStr(DialogResult.OK) Then Exit Sub
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' Der Dateiname ist auch im Eigenschaftsfeld: 
         '    me.openFileDialog1.filename enthalten
@@ -816,10 +794,7 @@ L0:
     Private Sub WriteLcuDataToDisk()
         'Mit der SaveFileDialog-Eigenschaft FileName
         'können Sie auf den ausgewählten Dateinamen zugreifen.
-        ' Ermitteln des gesamten Pfades
         Dim objWriter As StreamWriter = File.CreateText(SaveFileDialog1.FileName) 'An object of StreamWriter class
-
-        Dim FlName As String = Path.GetFullPath(SaveFileDialog1.FileName)
 
         ' These two steps replace the character at index 2 with "2", so a read reply such as
         ' "2,1,0,224,..." is stored as "2,2,0,224,...". Loading the file then sends it back as a
